@@ -30,8 +30,10 @@ Public Class RunningApp
         Loop
     End Function
 
+    ''' <summary>The open window with this title, once calls to it go to the program's thread: Mono runs
+    ''' them on the caller's own thread while it is still creating the window.</summary>
     Public Shared Function OpenForm(title As String) As Form
-        Return Forms().FirstOrDefault(Function(f) f.Text = title AndAlso f.IsHandleCreated)
+        Return Forms().FirstOrDefault(Function(f) f.Text = title AndAlso f.IsHandleCreated AndAlso f.InvokeRequired)
     End Function
 
     Public Shared Function WaitForm(title As String) As Form
