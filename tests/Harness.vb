@@ -47,11 +47,16 @@ Public Class RunningApp
 
     ''' <summary>Reads or does something on the program's thread, given a control of the form.</summary>
     Public Shared Function Ui(Of T)(form As Form, read As Func(Of Form, T)) As T
-        Return CType(form.Invoke(read, form), T)
+        Dim pending = form.BeginInvoke(read, form)
+        If Not pending.AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException() ' the program's thread has ended or hangs
+        Return CType(form.EndInvoke(pending), T)
     End Function
 
     Public Shared Sub Ui(form As Form, action As Action(Of Form))
-        form.Invoke(action, form)
+        Ui(form, Function(f)
+                     action(f)
+                     Return True
+                 End Function)
     End Sub
 
     Public Shared Function Find(form As Form, name As String) As Control
