@@ -100,10 +100,13 @@ Public Class MainTests
             Using program As New StartedProgram("-a")
                 StartedProgram.LogIn()
                 Dim main = StartedProgram.Window("JalmeTia ERP")
+                Dim create = Sub(vat As String)
+                                 StartedProgram.Click(main, MainSize, 813, 350) ' Company name
+                                 StartedProgram.Fill("ACME", "Street", "12345", "Town", "Land", vat, "1", "2", "3")
+                                 StartedProgram.Click(main, MainSize, 538, 686) ' Create VMD record
+                             End Sub
                 StartedProgram.Click(main, MainSize, 183, 281) ' VMD create
-                StartedProgram.Click(main, MainSize, 813, 350) ' Company name
-                StartedProgram.Fill("ACME", "Street", "12345", "Town", "Land", "DE12345", "1", "2", "3")
-                StartedProgram.Click(main, MainSize, 538, 686) ' Create VMD record
+                create("DE12345")
                 StartedProgram.Window(GetType(formLogin).Assembly.GetName().Name)
                 StartedProgram.Xdotool("key Return")
                 Assert.Equal(start, StartedProgram.Counter())
@@ -111,9 +114,7 @@ Public Class MainTests
                 StartedProgram.Click(main, MainSize, 538, 686)
                 StartedProgram.Window("Transaction failed")
                 StartedProgram.Xdotool("key Return")
-                StartedProgram.Click(main, MainSize, 813, 350)
-                StartedProgram.Fill("ACME", "Street", "12345", "Town", "Land", "DE12346", "1", "2", "3")
-                StartedProgram.Click(main, MainSize, 538, 686)
+                create("DE12346")
                 StartedProgram.Window("Transaction success")
                 Assert.Equal(start + 1, StartedProgram.Counter())
             End Using
