@@ -2,7 +2,7 @@ Imports System.Text.RegularExpressions
 
 Public Class formLogin
     'this class represents the user login view.
-    Private Sub form_login_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub formLogin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Debug.Print("Login form loading...")
     End Sub
 
