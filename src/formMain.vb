@@ -172,7 +172,7 @@ Public Class formMain
 
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles pictureboxWarning.Click
+    Private Sub pictureboxWarning_Click(sender As Object, e As EventArgs) Handles pictureboxWarning.Click
 
     End Sub
 End Class
